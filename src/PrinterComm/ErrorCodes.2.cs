@@ -1,0 +1,397 @@
+using System;
+using System.Linq;
+
+namespace PrinterComm
+{
+    #region enums
+
+    /// <summary>
+    /// enum containing error codes sent from printer
+    /// </summary>
+    enum ErrorCodes : int
+    {
+        /// <summary>
+        /// Values are the numbers the printer reports, so none may be renumbered. The enum is
+        /// int-based, so any reported int casts to ErrorCodes without error, named or not; an
+        /// unnamed one prints as its bare number.
+        /// </summary>
+        ERR_NONE = 0,
+        /// <summary>
+        /// Codes 1 to 8 form a general set with no BEGIN or END marker, so a range test over the
+        /// groups below will not place them in any group.
+        /// </summary>
+        ERR_ENGINE_NOT_READY = 1,
+        ERR_BOOT_REGION_INTEGRITY = 2,
+        ERR_PROGRAM_REGION_INTEGRITY = 3,
+        ERR_WATCHDOG_TIMER = 4,
+        ERR_FW_UPGRADE_INCOMPAT = 5,
+        ERR_EP_DIAG_MODE = 6,
+        ERR_FW_UPGRADE_FAILED = 7,
+        ERR_CRITICAL_ERROR = 8,
+        /* ZMJ error group begin */
+        ERR_ZMJ_GROUP_BEGIN = 1000,
+        /// <summary>
+        /// Every grouped code is BEGIN plus an offset, so the number alone identifies it. For
+        /// example, 1003 is ERR_ZMJ_GROUP_BEGIN + 3, ERR_ZMJ_JOB_XML_PARSE. Changing an offset
+        /// makes a reported code read as a different error.
+        /// </summary>
+        ERR_ZMJ_CMD_INVALID = ERR_ZMJ_GROUP_BEGIN + 1,
+        ERR_ZMJ_CMD_PROCESSING = ERR_ZMJ_GROUP_BEGIN + 2,
+        ERR_ZMJ_JOB_XML_PARSE = ERR_ZMJ_GROUP_BEGIN + 3,
+        ERR_ZMJ_JOB_ALREADY_OPEN = ERR_ZMJ_GROUP_BEGIN + 4,
+        ERR_ZMJ_JOB_ID_INVALID = ERR_ZMJ_GROUP_BEGIN + 5,
+        ERR_ZMJ_ZMOTIF_VER_INVALID = ERR_ZMJ_GROUP_BEGIN + 6,
+        ERR_ZMJ_NUM_COPIES_OUTOFRANGE = ERR_ZMJ_GROUP_BEGIN + 7,
+        ERR_ZMJ_IDENT_ERR = ERR_ZMJ_GROUP_BEGIN + 8,
+        ERR_ZMJ_NO_XML_ERR = ERR_ZMJ_GROUP_BEGIN + 9,
+        ERR_ZMJ_NO_TYPE_ERR = ERR_ZMJ_GROUP_BEGIN + 10,
+        ERR_ZMJ_UNKNOWN_TYPE_ERR = ERR_ZMJ_GROUP_BEGIN + 11,
+        ERR_ZMJ_DECRYPT_ERR = ERR_ZMJ_GROUP_BEGIN + 12,
+        ERR_ZMJ_NO_MAG_INSTALLED = ERR_ZMJ_GROUP_BEGIN + 13,
+        /// <summary>
+        /// Each group spans exactly 1000 values, BEGIN through END, and the next BEGIN is END + 1.
+        /// For codes of 1000 and up, integer division by 1000 gives the group: 7035 / 1000 = 7, the
+        /// engine group, where 7035 is ERR_ENG_CARD_JAM_MAG.
+        /// </summary>
+        ERR_ZMJ_GROUP_END = 1999,
+
+        /* Image error group begin */
+        ERR_IMG_GROUP_BEGIN = 2000,
+        ERR_IMG_IMAGE_TO_PRINT_AREA = ERR_IMG_GROUP_BEGIN + 1,
+        ERR_IMG_PRINT_TO_MEDIA_AREA = ERR_IMG_GROUP_BEGIN + 2,
+        ERR_IMG_FONT_RENDER = ERR_IMG_GROUP_BEGIN + 3,
+        ERR_IMG_DRAWING_RENDER = ERR_IMG_GROUP_BEGIN + 4,
+        ERR_IMG_IPD_DATA_INVALID = ERR_IMG_GROUP_BEGIN + 5,
+        ERR_IMG_IPD_RCV = ERR_IMG_GROUP_BEGIN + 6,
+        ERR_IMG_IPD_TX_TO_JSCHED = ERR_IMG_GROUP_BEGIN + 7,
+        ERR_IMG_ICOMP_RCV = ERR_IMG_GROUP_BEGIN + 8,
+        ERR_IMG_IPD_ABORT = ERR_IMG_GROUP_BEGIN + 9,
+        ERR_IMG_GROUP_END = 2999,
+
+        /* ZMC printer command error group begin */
+        ERR_ZMC_GROUP_BEGIN = 3000,
+        ERR_ZMC_PRINTER_OFFLINE = ERR_ZMC_GROUP_BEGIN + 1,
+        ERR_ZMC_PRINTER_BUSY = ERR_ZMC_GROUP_BEGIN + 2,
+        /// <summary>
+        /// ERR_ZMC_CMD_INVALID (3003) and ERR_ZMJ_CMD_INVALID (1001) share a suffix but are
+        /// different codes in different groups, so match on the value, not on the name ending.
+        /// </summary>
+        ERR_ZMC_CMD_INVALID = ERR_ZMC_GROUP_BEGIN + 3,
+        ERR_ZMC_SUBCMD_INVALID = ERR_ZMC_GROUP_BEGIN + 4,
+        ERR_ZMC_PARAM_01_INVALID = ERR_ZMC_GROUP_BEGIN + 5,
+        ERR_ZMC_PARAM_02_INVALID = ERR_ZMC_GROUP_BEGIN + 6,
+        ERR_ZMC_PARAM_03_INVALID = ERR_ZMC_GROUP_BEGIN + 7,
+        ERR_ZMC_CMD_PROCESSING = ERR_ZMC_GROUP_BEGIN + 8,
+        ERR_ZMC_RESPONSE_TOOBIG = ERR_ZMC_GROUP_BEGIN + 9,
+        ERR_ZMC_EXPECTED_HOST_READ = ERR_ZMC_GROUP_BEGIN + 10,
+        ERR_ZMC_EXPECTED_HOST_WRITE = ERR_ZMC_GROUP_BEGIN + 11,
+        ERR_ZMC_DATA_UNDERFLOW = ERR_ZMC_GROUP_BEGIN + 12,
+        ERR_ZMC_DATA_OVERFLOW = ERR_ZMC_GROUP_BEGIN + 13,
+        ERR_ZMC_COMM_SYNC = ERR_ZMC_GROUP_BEGIN + 14,
+        ERR_ZMC_END_ACTION = ERR_ZMC_GROUP_BEGIN + 15,
+        ERR_ZMC_CANCEL_ACTION = ERR_ZMC_GROUP_BEGIN + 16,
+        ERR_ZMC_START_ACTION_NONE = ERR_ZMC_GROUP_BEGIN + 17,
+        ERR_ZMC_START_ACTION_ALREADY = ERR_ZMC_GROUP_BEGIN + 18,
+        ERR_ZMC_JOB_DATA = ERR_ZMC_GROUP_BEGIN + 19,
+        /// <summary>
+        /// ERR_ZMC_MEMPOOL_ALLOC (3020) and ERR_MEM_POOL_ALLOC (6015) likewise differ; the group
+        /// prefix decides which one a number means.
+        /// </summary>
+        ERR_ZMC_MEMPOOL_ALLOC = ERR_ZMC_GROUP_BEGIN + 20,
+        ERR_ZMC_XML_PARSE = ERR_ZMC_GROUP_BEGIN + 21,
+        ERR_ZMC_PAYLOAD_LEN_INVALID = ERR_ZMC_GROUP_BEGIN + 22,
+        ERR_ZMC_HMAC_MISSING = ERR_ZMC_GROUP_BEGIN + 23,
+        ERR_ZMC_PAYLOAD_CONTENT_INVALID = ERR_ZMC_GROUP_BEGIN + 24,
+        ERR_ZMC_DEVICE_RESERVATION_FAIL = ERR_ZMC_GROUP_BEGIN + 25,
+        ERR_ZMC_GROUP_END = 3999,
+
+        /* Media error group begin */
+        ERR_MED_GROUP_BEGIN = 4000,
+        ERR_MED_CARD_OUT = ERR_MED_GROUP_BEGIN + 1,
+        ERR_MED_CARD_INVALID = ERR_MED_GROUP_BEGIN + 2,
+        ERR_MED_CARD_JAM = ERR_MED_GROUP_BEGIN + 3,
+        /// <summary>
+        /// The TBD entries occupy offsets 4 to 9 of the media group as named members, and the
+        /// numbering continues after them, so ERR_MED_INTM_OUT is 4000 + 10 = 4010.
+        /// </summary>
+        ERR_MED_TBD1 = ERR_MED_GROUP_BEGIN + 4,
+        ERR_MED_TBD2 = ERR_MED_GROUP_BEGIN + 5,
+        ERR_MED_TBD3 = ERR_MED_GROUP_BEGIN + 6,
+        ERR_MED_TBD4 = ERR_MED_GROUP_BEGIN + 7,
+        ERR_MED_TBD5 = ERR_MED_GROUP_BEGIN + 8,
+        ERR_MED_TBD6 = ERR_MED_GROUP_BEGIN + 9,
+        ERR_MED_INTM_OUT = ERR_MED_GROUP_BEGIN + 10,
+        ERR_MED_INTM_INVALID = ERR_MED_GROUP_BEGIN + 11,
+        ERR_MED_INTM_JAM = ERR_MED_GROUP_BEGIN + 12,
+        ERR_MED_INTM_MOTION = ERR_MED_GROUP_BEGIN + 13,
+        ERR_MED_CARD_NOT_DETECTED = ERR_MED_GROUP_BEGIN + 14,
+        ERR_MED_CARD_INSERT_TIMEOUT = ERR_MED_GROUP_BEGIN + 15,
+        ERR_MED_CARD_OUT_NOT_REQRD_YET = ERR_MED_GROUP_BEGIN + 16,
+        ERR_MED_INTM_AUTH_FAIL = ERR_MED_GROUP_BEGIN + 17,
+        ERR_MED_GROUP_END = 4999,
+
+        /* Donor error group begin */
+        ERR_DON_GROUP_BEGIN = 5000,
+        ERR_DON_RIBBON_OUT = ERR_DON_GROUP_BEGIN + 1,
+        ERR_DON_RIBBON_INVALID = ERR_DON_GROUP_BEGIN + 2,
+        ERR_DON_RIBBON_JAM = ERR_DON_GROUP_BEGIN + 3,
+        ERR_DON_RIBBON_MOTION = ERR_DON_GROUP_BEGIN + 4,
+        ERR_DON_RIBBON_ADC = ERR_DON_GROUP_BEGIN + 5,
+        ERR_DON_RIBBON_BEMF = ERR_DON_GROUP_BEGIN + 6,
+        ERR_DON_RIBBON_COLOR_DETECT = ERR_DON_GROUP_BEGIN + 7,
+        ERR_DON_RIBBON_AUTH_FAIL = ERR_DON_GROUP_BEGIN + 8,
+        ERR_DON_GROUP_END = 5999,
+
+        /* Memory pool error group begin */
+        ERR_MEM_GROUP_BEGIN = 6000,
+        ERR_MEM_OUT_OF_RAM = ERR_MEM_GROUP_BEGIN + 1,
+        ERR_MEM_OUT_OF_FLASH_EXT = ERR_MEM_GROUP_BEGIN + 2,
+        ERR_MEM_OUT_OF_FLASH_INT = ERR_MEM_GROUP_BEGIN + 3,
+        ERR_MEM_OUT_OF_NVM = ERR_MEM_GROUP_BEGIN + 4,
+        ERR_MEM_DATA_STORE = ERR_MEM_GROUP_BEGIN + 5,
+        ERR_MEM_DATA_DELETE = ERR_MEM_GROUP_BEGIN + 6,
+        ERR_MEM_FONT_STORE = ERR_MEM_GROUP_BEGIN + 7,
+        ERR_MEM_FONT_DELETE = ERR_MEM_GROUP_BEGIN + 8,
+        ERR_MEM_FLASH_PROG_FPGA = ERR_MEM_GROUP_BEGIN + 9,
+        ERR_MEM_FLASH_ERASE_FPGA = ERR_MEM_GROUP_BEGIN + 10,
+        ERR_MEM_FLASH_PROG_EP = ERR_MEM_GROUP_BEGIN + 11,
+        ERR_MEM_FLASH_ERASE_EP = ERR_MEM_GROUP_BEGIN + 12,
+        ERR_MEM_FLASH_PROG_IP = ERR_MEM_GROUP_BEGIN + 13,
+        ERR_MEM_FLASH_ERASE_IP = ERR_MEM_GROUP_BEGIN + 14,
+        ERR_MEM_POOL_ALLOC = ERR_MEM_GROUP_BEGIN + 15,
+        ERR_MEM_POOL_DEALLOC = ERR_MEM_GROUP_BEGIN + 16,
+        ERR_MEM_NVM_EP_COMMS = ERR_MEM_GROUP_BEGIN + 17,
+        ERR_MEM_NVM_CRC = ERR_MEM_GROUP_BEGIN + 18,
+        ERR_MEM_NVM_ACCESS = ERR_MEM_GROUP_BEGIN + 19,
+        ERR_MEM_NVM_INIT = ERR_MEM_GROUP_BEGIN + 20,
+        ERR_MEM_NVM_BACKUP = ERR_MEM_GROUP_BEGIN + 21,
+        ERR_MEM_NVM_RESTORE = ERR_MEM_GROUP_BEGIN + 22,
+        ERR_MEM_FLASH_OPEN_OR_CLOSE = ERR_MEM_GROUP_BEGIN + 23,
+        ERR_MEM_FLASH_PROG_NVM_BKUP = ERR_MEM_GROUP_BEGIN + 24,
+        ERR_MEM_FLASH_ERASE_NVM_BKUP = ERR_MEM_GROUP_BEGIN + 25,
+        ERR_MEM_GROUP_END = 6999,
+
+        /* Engine error group begin */
+        ERR_ENG_GROUP_BEGIN = 7000,
+        ERR_ENG_CARD_FEED = ERR_ENG_GROUP_BEGIN + 1,
+        ERR_ENG_CARD_CLEAN = ERR_ENG_GROUP_BEGIN + 2,
+        ERR_ENG_CARD_FLIP = ERR_ENG_GROUP_BEGIN + 3,
+        ERR_ENG_CARD_EJECT = ERR_ENG_GROUP_BEGIN + 4,
+        ERR_ENG_HEAD_TEMP_OVER = ERR_ENG_GROUP_BEGIN + 5,
+        ERR_ENG_HEAD_TEMP_UNDER = ERR_ENG_GROUP_BEGIN + 6,
+        ERR_ENG_PROTOCOL = ERR_ENG_GROUP_BEGIN + 7,
+        ERR_ENG_DOOR_OPEN = ERR_ENG_GROUP_BEGIN + 8,
+        ERR_ENG_EP_SCRIPT_INVALID = ERR_ENG_GROUP_BEGIN + 9,
+        ERR_ENG_PH_CAM_HOME = ERR_ENG_GROUP_BEGIN + 10,
+        ERR_ENG_XFER_ROLLERS_TEMP_OVER = ERR_ENG_GROUP_BEGIN + 11,
+        ERR_ENG_XFER_ROLLERS_TEMP_UNDER = ERR_ENG_GROUP_BEGIN + 12,
+        ERR_ENG_MOT_VOLT_RANGE = ERR_ENG_GROUP_BEGIN + 13,
+        ERR_ENG_EP_SCRIPT_PROCESSING = ERR_ENG_GROUP_BEGIN + 14,
+        ERR_ENG_MAG_RETRACE = ERR_ENG_GROUP_BEGIN + 15,
+        ERR_ENG_CARD_XFER = ERR_ENG_GROUP_BEGIN + 16,
+        ERR_ENG_CARD_REJECT = ERR_ENG_GROUP_BEGIN + 17,
+        ERR_ENG_SMART_POSITION = ERR_ENG_GROUP_BEGIN + 18,
+        ERR_ENG_EP_SCRIPT_CONTENT = ERR_ENG_GROUP_BEGIN + 19,
+        ERR_ENG_EP_SCRIPT_TX = ERR_ENG_GROUP_BEGIN + 20,
+        ERR_ENG_PRINT_PATH_INIT_JAM = ERR_ENG_GROUP_BEGIN + 21,
+        ERR_ENG_FLIPPER_INIT_FAILURE = ERR_ENG_GROUP_BEGIN + 22,
+        ERR_ENG_SMARTCARD_CAM = ERR_ENG_GROUP_BEGIN + 23,
+        ERR_ENG_CARD_JAM_OPTIONS = ERR_ENG_GROUP_BEGIN + 24,
+        /// <summary>
+        /// The UNUSED entries hold offsets 25, 30, 31 and 33 of the engine group, so a reported
+        /// 7025 casts to ERR_ENG_UNUSED_02 rather than to an unnamed value.
+        /// </summary>
+        ERR_ENG_UNUSED_02 = ERR_ENG_GROUP_BEGIN + 25,
+        ERR_ENG_CARD_JAM_FLIPPER = ERR_ENG_GROUP_BEGIN + 26,
+        ERR_ENG_DRAWER_OPEN = ERR_ENG_GROUP_BEGIN + 27,
+        ERR_ENG_FEED_DOOR_OPEN = ERR_ENG_GROUP_BEGIN + 28,
+        ERR_ENG_FLIPPER_MOVE_FAIL = ERR_ENG_GROUP_BEGIN + 29,
+        ERR_ENG_UNUSED_03 = ERR_ENG_GROUP_BEGIN + 30,
+        ERR_ENG_UNUSED_04 = ERR_ENG_GROUP_BEGIN + 31,
+        ERR_ENG_CARD_JAM_ATM = ERR_ENG_GROUP_BEGIN + 32,
+        ERR_ENG_UNUSED_05 = ERR_ENG_GROUP_BEGIN + 33,
+        ERR_ENG_REJECT_BIN_FULL = ERR_ENG_GROUP_BEGIN + 34,
+        ERR_ENG_CARD_JAM_MAG = ERR_ENG_GROUP_BEGIN + 35,
+        ERR_ENG_CARD_JAM_PRINT_PATH = ERR_ENG_GROUP_BEGIN + 36,
+        ERR_ENG_CARD_JAM_SYNC = ERR_ENG_GROUP_BEGIN + 37,
+        ERR_ENG_CARD_JAM_ENG_ENTRANCE = ERR_ENG_GROUP_BEGIN + 38,
+        ERR_ENG_CARD_JAM_EXIT = ERR_ENG_GROUP_BEGIN + 39,
+        ERR_ENG_INIT_FLIPPER = ERR_ENG_GROUP_BEGIN + 40,
+        ERR_ENG_INIT_PH_CAM = ERR_ENG_GROUP_BEGIN + 41,
+        ERR_ENG_INIT_PRINT_PATH = ERR_ENG_GROUP_BEGIN + 42,
+        ERR_ENG_INIT_OPTIONS = ERR_ENG_GROUP_BEGIN + 43,
+        ERR_ENG_INIT_SMARTCARD_CAM = ERR_ENG_GROUP_BEGIN + 44,
+        ERR_ENG_GROUP_END = 7999,
+
+        /* ICAO Keyboard/MiniPad error group begin */
+        ERR_OCP_GROUP_BEGIN = 8000,
+        ERR_OCP_UNRESPONSIVE = ERR_OCP_GROUP_BEGIN + 1,
+        ERR_OCP_TX = ERR_OCP_GROUP_BEGIN + 2,
+        ERR_OCP_GROUP_END = 8999,
+
+        /* Mag bus error group begin */
+        ERR_MAG_GROUP_BEGIN = 9000,
+        ERR_MAG_READ = ERR_MAG_GROUP_BEGIN + 1,
+        ERR_MAG_WRITE_VERIF = ERR_MAG_GROUP_BEGIN + 2,
+        ERR_MAG_RCV = ERR_MAG_GROUP_BEGIN + 3,
+        ERR_MAG_NO_FLUX_CHGS = ERR_MAG_GROUP_BEGIN + 4,
+        ERR_MAG_GROUP_END = 9999,
+
+        /* Contact bus error group begin */
+        ERR_CONTACT_GROUP_BEGIN = 10000,
+        ERR_CONTACT_READ = ERR_CONTACT_GROUP_BEGIN + 1,
+        ERR_CONTACT_WRITE_VERIF = ERR_CONTACT_GROUP_BEGIN + 2,
+        ERR_CONTACT_GROUP_END = 10999,
+
+        /* Contactless bus error group begin */
+        ERR_CONTACTLESS_GROUP_BEGIN = 11000,
+        ERR_CONTACTLESS_READ = ERR_CONTACTLESS_GROUP_BEGIN + 1,
+        ERR_CONTACTLESS_WRITE_VERIF = ERR_CONTACTLESS_GROUP_BEGIN + 2,
+        ERR_CONTACTLESS_GROUP_END = 11999,
+
+        /* USB error group begin */
+        ERR_USB_GROUP_BEGIN = 12000,
+        ERR_USB_LOCKED = ERR_USB_GROUP_BEGIN + 1,
+        ERR_USB_OPEN_FAIL = ERR_USB_GROUP_BEGIN + 2,
+        ERR_USB_HANDLE_ERROR = ERR_USB_GROUP_BEGIN + 3,
+        ERR_USB_SHORT_MSG = ERR_USB_GROUP_BEGIN + 4,
+        ERR_USB_MSG_ERROR = ERR_USB_GROUP_BEGIN + 5,
+        ERR_USB_PAYLOAD_PENDING = ERR_USB_GROUP_BEGIN + 6,
+        ERR_USB_PAYLOAD_TOOBIG = ERR_USB_GROUP_BEGIN + 7,
+        ERR_USB_RESTART = ERR_USB_GROUP_BEGIN + 8,
+        ERR_USB_MSG_SYNC_ERROR = ERR_USB_GROUP_BEGIN + 9,
+        ERR_USB_GROUP_END = 12999,
+
+        /* JSched/Job error group begin */
+        ERR_JOB_GROUP_BEGIN = 13000,
+        ERR_JOB_CREATION = ERR_JOB_GROUP_BEGIN + 1,
+        ERR_JOB_QUEUE = ERR_JOB_GROUP_BEGIN + 2,
+        ERR_JOB_NOT_FOUND = ERR_JOB_GROUP_BEGIN + 3,
+        ERR_JOB_INSUF_MEM_TO_ACCEPT = ERR_JOB_GROUP_BEGIN + 4,
+        ERR_JOB_EP_PROCESSING = ERR_JOB_GROUP_BEGIN + 5,
+        ERR_JOB_CANCELLED = ERR_JOB_GROUP_BEGIN + 6,
+        ERR_JOB_ABORTED = ERR_JOB_GROUP_BEGIN + 7,
+        ERR_JOB_ALREADY_MAX_NUM = ERR_JOB_GROUP_BEGIN + 8,
+        ERR_JOB_GROUP_END = 13999,
+
+        /* HCB error group begin */
+        ERR_HCB_GROUP_BEGIN = 14000,
+        ERR_HCB_MISSING = ERR_HCB_GROUP_BEGIN + 1,
+        ERR_HCB_BULB = ERR_HCB_GROUP_BEGIN + 2,
+        ERR_HCB_SENSOR = ERR_HCB_GROUP_BEGIN + 3,
+        ERR_HCB_BOOTLOADER_MODE = ERR_HCB_GROUP_BEGIN + 4,
+        ERR_HCB_GROUP_END = 14999,
+
+        /* MAB error group begin */
+        ERR_MAB_GROUP_BEGIN = 15000,
+        ERR_MAB_MISSING = ERR_MAB_GROUP_BEGIN + 1,
+        ERR_MAB_BOOTLOADER_MODE = ERR_MAB_GROUP_BEGIN + 2,
+        ERR_MAB_GROUP_END = 15999,
+
+        /// <summary>
+        /// The security group follows the same 1000-wide layout, 16000 to 16999, like the groups
+        /// that carry a heading comment.
+        /// </summary>
+        ERR_SEC_GROUP_BEGIN = 16000,
+        ERR_SEC_PASSKEY_INVALID = ERR_SEC_GROUP_BEGIN + 1,
+        ERR_SEC_INVALID_CRYPTO_KEY = ERR_SEC_GROUP_BEGIN + 2,
+        ERR_SEC_AUTHENTICATION_FAIL = ERR_SEC_GROUP_BEGIN + 3,
+        ERR_SEC_INVALID_PRINTER_DATA = ERR_SEC_GROUP_BEGIN + 4,
+        ERR_SEC_INVALID_HMAC = ERR_SEC_GROUP_BEGIN + 5,
+        ERR_SEC_UNSUPPORTED_ACTION = ERR_SEC_GROUP_BEGIN + 6,
+        ERR_SEC_GROUP_END = 16999,
+
+        /* LAM error group begin */
+        ERR_LAM_GROUP_BEGIN = 17000,
+        ERR_LAM_MISSING = ERR_LAM_GROUP_BEGIN + 1,
+        ERR_LAM_INITIALIZATION = ERR_LAM_GROUP_BEGIN + 2,
+        ERR_LAM_UNKNOWN_ERR = ERR_LAM_GROUP_BEGIN + 3,
+        ERR_LAM_MAB_MISSING = ERR_LAM_GROUP_BEGIN + 4,
+        ERR_LAM_TOP_LAM_FEED = ERR_LAM_GROUP_BEGIN + 5,
+        ERR_LAM_BOT_LAM_FEED = ERR_LAM_GROUP_BEGIN + 6,
+        ERR_LAM_TOP_REGISTRATION = ERR_LAM_GROUP_BEGIN + 7,
+        ERR_LAM_STAGING = ERR_LAM_GROUP_BEGIN + 8,
+        ERR_LAM_EARLY_JAM = ERR_LAM_GROUP_BEGIN + 9,
+        ERR_LAM_MID_JAM = ERR_LAM_GROUP_BEGIN + 10,
+        ERR_LAM_LATE_JAM = ERR_LAM_GROUP_BEGIN + 11,
+        ERR_LAM_POLL_TIMEOUT = ERR_LAM_GROUP_BEGIN + 12,
+        ERR_LAM_TOP_HEATER_FAIL = ERR_LAM_GROUP_BEGIN + 13,
+        ERR_LAM_BOT_HEATER_FAIL = ERR_LAM_GROUP_BEGIN + 14,
+        ERR_LAM_TOP_OVER_TEMP = ERR_LAM_GROUP_BEGIN + 15,
+        ERR_LAM_BOT_OVER_TEMP = ERR_LAM_GROUP_BEGIN + 16,
+        ERR_LAM_TOP_CUTTER_STALL = ERR_LAM_GROUP_BEGIN + 17,
+        ERR_LAM_BOT_CUTTER_STALL = ERR_LAM_GROUP_BEGIN + 18,
+        ERR_LAM_TOP_CUTTER_FAIL = ERR_LAM_GROUP_BEGIN + 19,
+        ERR_LAM_BOT_CUTTER_FAIL = ERR_LAM_GROUP_BEGIN + 20,
+        ERR_LAM_TOP_SENSOR_FAIL = ERR_LAM_GROUP_BEGIN + 21,
+        ERR_LAM_BOT_SENSOR_FAIL = ERR_LAM_GROUP_BEGIN + 22,
+        ERR_LAM_FAN_FAIL = ERR_LAM_GROUP_BEGIN + 23,
+        ERR_LAM_EEPROM_CORRUPT = ERR_LAM_GROUP_BEGIN + 24,
+        /// <summary>
+        /// The TBD entries here hold offsets 25, 35 to 37 and 39 of the laminator group; giving one
+        /// a meaning changes how that reported number is read.
+        /// </summary>
+        ERR_LAM_TBD3 = ERR_LAM_GROUP_BEGIN + 25,
+        ERR_LAM_BOTH_LAMINATES_OUT = ERR_LAM_GROUP_BEGIN + 26,
+        ERR_LAM_TOP_LAMINATE_OUT = ERR_LAM_GROUP_BEGIN + 27,
+        ERR_LAM_BOTTOM_LAMINATE_OUT = ERR_LAM_GROUP_BEGIN + 28,
+        ERR_LAM_INVALID_TOP_LAMINATE = ERR_LAM_GROUP_BEGIN + 29,
+        ERR_LAM_INVALID_BOT_LAMINATE = ERR_LAM_GROUP_BEGIN + 30,
+        ERR_LAM_BOT_REGISTRATION = ERR_LAM_GROUP_BEGIN + 31,
+        ERR_LAM_REMOVE_TOP_LAMINATE = ERR_LAM_GROUP_BEGIN + 32,
+        ERR_LAM_REMOVE_BOTTOM_LAMINATE = ERR_LAM_GROUP_BEGIN + 33,
+        ERR_LAM_REMOVE_BOTH_LAMINATES = ERR_LAM_GROUP_BEGIN + 34,
+        ERR_LAM_TBD13 = ERR_LAM_GROUP_BEGIN + 35,
+        ERR_LAM_TBD14 = ERR_LAM_GROUP_BEGIN + 36,
+        ERR_LAM_TBD15 = ERR_LAM_GROUP_BEGIN + 37,
+        ERR_LAM_DOOR_OPEN = ERR_LAM_GROUP_BEGIN + 38,
+        ERR_LAM_TBD16 = ERR_LAM_GROUP_BEGIN + 39,
+        ERR_LAM_INITIALIZING = ERR_LAM_GROUP_BEGIN + 40,
+        ERR_LAM_BOOTLOADER_MODE = ERR_LAM_GROUP_BEGIN + 41,
+        ERR_LAM_MAB_BOOTLOADER_MODE = ERR_LAM_GROUP_BEGIN + 42,
+        ERR_LAM_GROUP_END = 17999,
+
+        /* Ethernet error group begin */
+        ERR_ENET_GROUP_BEGIN = 18000,
+        ERR_ENET_OPEN_FAIL = ERR_ENET_GROUP_BEGIN + 1,
+        ERR_ENET_GROUP_END = 18999,
+
+        /* Wi-fi error group begin */
+        ERR_WIFI_GROUP_BEGIN = 19000,
+        ERR_WIFI_OPEN_FAIL = ERR_WIFI_GROUP_BEGIN + 1,
+        ERR_WIFI_ACCESS_POINT_MISSING = ERR_WIFI_GROUP_BEGIN + 2,
+        ERR_WIFI_LINK_LOST = ERR_WIFI_GROUP_BEGIN + 3,
+        ERR_WIFI_INCOMPATIBLE_NETWORK = ERR_WIFI_GROUP_BEGIN + 4,
+        ERR_WIFI_ASSOCIATION_FAILED = ERR_WIFI_GROUP_BEGIN + 5,
+        ERR_WIFI_CONNECTION_FAILED = ERR_WIFI_GROUP_BEGIN + 6,
+        ERR_WIFI_GROUP_END = 19999,
+
+        /* Barcode error group begin */
+        ERR_BARCODE_GROUP_BEGIN = 20000,
+        ERR_SCAN_BARCODE_INIT = ERR_BARCODE_GROUP_BEGIN + 1,
+        ERR_SCAN_BARCODE_READ = ERR_BARCODE_GROUP_BEGIN + 2,
+        ERR_SCAN_BARCODE_NODATA = ERR_BARCODE_GROUP_BEGIN + 3,
+        ERR_BARCODE_GROUP_END = 20999,
+
+        /* Stacker group begin */
+        ERR_STACKER_GROUP_BEGIN = 21000,
+        ERR_STACKER_MISSING = ERR_STACKER_GROUP_BEGIN + 1,
+        ERR_INVALID_STACKER_CONFIG = ERR_STACKER_GROUP_BEGIN + 2,
+        ERR_STACKER_INIT_FAIL = ERR_STACKER_GROUP_BEGIN + 3,
+        ERR_STACKER_CARD_JAM = ERR_STACKER_GROUP_BEGIN + 4,
+        ERR_STACKER_ELEVATOR_JAM = ERR_STACKER_GROUP_BEGIN + 5,
+        ERR_STACKER_COMM_FAIL = ERR_STACKER_GROUP_BEGIN + 6,
+        /// <summary>
+        /// Offsets jump from 6 to 10, so 21007 to 21009 have no member; a cast gives an unnamed
+        /// value and Enum.IsDefined returns false. Do not assume offsets within a group are
+        /// contiguous.
+        /// </summary>
+        ERR_STACKER_FW_MISSING = ERR_STACKER_GROUP_BEGIN + 10,
+        /// <summary>
+        /// 21999 closes the last group; a code above it falls in no group.
+        /// </summary>
+        ERR_STACKER_GROUP_END = 21999,
+    }
+
+    #endregion
+}
