@@ -23,6 +23,9 @@ namespace PrinterComm.Tests
                 Enum.GetNames(mono).Select(n => (n, (int)Enum.Parse(mono, n))));
 
             Assert.Equal(CardSize.CARD_SIZE_EDGE_TO_EDGE, default(CardSize));
+            Assert.Equal(
+                Zebra.Printing.Communication.Hx6X4ZMInterfaces.CardSize.CARD_SIZE_EDGE_TO_EDGE,
+                default(Zebra.Printing.Communication.Hx6X4ZMInterfaces.CardSize));
         }
     }
 }

@@ -2,7 +2,7 @@ using System;
 using System.Xml.Serialization;
 using Zebra.Printing.ZMJXML;
 
-namespace Zebra.Printing.Communication
+namespace Zebra.Printing.Communication.Hx6X4ZMInterfaces
 {
     public struct AllMediaInfo
     {
