@@ -24,8 +24,8 @@ namespace PrinterComm.Tests
 
             Assert.Equal(CardSize.CARD_SIZE_EDGE_TO_EDGE, default(CardSize));
             Assert.Equal(
-                Zebra.Printing.Communication.Hx6X4ZMInterfaces.CardSize.CARD_SIZE_EDGE_TO_EDGE,
-                default(Zebra.Printing.Communication.Hx6X4ZMInterfaces.CardSize));
+                Zebra.Printing.Communication.ZMInterfaces.CardSize.CARD_SIZE_EDGE_TO_EDGE,
+                default(Zebra.Printing.Communication.ZMInterfaces.CardSize));
         }
     }
 }

@@ -2,7 +2,7 @@ using System;
 using System.Xml.Serialization;
 using Zebra.Printing.ZMJXML;
 
-namespace Zebra.Printing.Communication.Hx6X4ZMInterfaces
+namespace Zebra.Printing.Communication.ZMInterfaces
 {
     public struct AllMediaInfo
     {
